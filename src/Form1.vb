@@ -39,7 +39,7 @@ Partial Public Class Form1
     ''' Shows the field-of-view boxes and hides the working-distance ones. It recalculates only when
     ''' both inputs hold text.
     ''' </summary>
-    Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged
         lblCalcValue.Text = "Working Distance"
         For Each lensItem In LensList
             lensItem.TbFovh.Visible = True
@@ -65,7 +65,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Switches to field of view as the input and shows only the working-distance boxes.
     ''' </summary>
-    Private Sub RadioButton2_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RadioButton2_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton2.CheckedChanged
         lblCalcValue.Text = "Horizontal Field of View"
         For Each lensItem In LensList
             lensItem.TbFovh.Visible = False
@@ -173,7 +173,7 @@ Partial Public Class Form1
         Return 1.3D
     End Function
 
-    Private Sub txtCalculationValue_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtCalculationValue_TextChanged(sender As Object, e As EventArgs) Handles txtCalculationValue.TextChanged
         CalculateForm()
     End Sub
 
@@ -181,7 +181,7 @@ Partial Public Class Form1
         CalculateForm()
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
         ' With no type checked, it only warns and leaves the earlier results on screen.
         If CheckBox1.CheckState = CheckState.Unchecked And CheckBox2.CheckState = CheckState.Unchecked Then
             MsgBox("Please select a barcode type", vbOKOnly, "Error")
@@ -193,7 +193,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox2_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox2_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox2.CheckedChanged
         If CheckBox1.CheckState = CheckState.Unchecked And CheckBox2.CheckState = CheckState.Unchecked Then
             MsgBox("Please select a barcode type", vbOKOnly, "Error")
         Else
@@ -212,7 +212,7 @@ Partial Public Class Form1
         ' runs.
         Try
             CalcValue = txtCalculationValue.Text
-            ModuleWidth = txtModuleWidth.Text
+            ModuleWidth = txtModuleWidth.Value
         Catch ex As InvalidCastException
         End Try
 
