@@ -242,9 +242,12 @@ Partial Public Class Form1
                     lensItem.TbFovv.ForeColor = Color.Red
                 Else
                     lensItem.TbFovv.Text = "N/A"
-                    ' Out-of-range results are grey, and results in range are white.
+                    ' Out-of-range results are grey with the default text colour, and results in range are
+                    ' white with red text.
                     lensItem.TbFovh.BackColor = System.Drawing.SystemColors.Control
                     lensItem.TbFovv.BackColor = System.Drawing.SystemColors.Control
+                    lensItem.TbFovh.ForeColor = System.Drawing.SystemColors.WindowText
+                    lensItem.TbFovv.ForeColor = System.Drawing.SystemColors.WindowText
                 End If
             Next
             For Each reader In BCRList

@@ -59,6 +59,11 @@ Public Class Form1Tests
             ' 2 * (200 + 8) * tan(26 deg), and with 20 deg.
             Assert.Equal("203", form.txtAbr3106Fovh.Text)
             Assert.Equal("151", form.txtAbr3106Fovv.Text)
+            ' The 4.3 mm Microvideo row is in range at 20 and out of range again at 200.
+            form.txtCalculationValue.Text = "20"
+            Assert.Equal(Color.Red, form.txtIvuWvgaMvFovvL4.ForeColor)
+            form.txtCalculationValue.Text = "200"
+            Assert.Equal(SystemColors.WindowText, form.txtIvuWvgaMvFovvL4.ForeColor)
         End Using
     End Sub
 
