@@ -221,21 +221,21 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        Dim fieldOfView, MaxRes, WorkingDistance
+        Dim MaxFieldOfView, MaxFocusingDistance, LensResult
 
         ' Loop every standard in list
         If RadioButton1.Checked Then
             For Each lensItem In LensList
                 ' The largest field of view for a lens assumes 3 pixels per module. For example,
                 ' 1920 pixels at module width 0.2 gives 128.
-                fieldOfView = (lensItem.HorizontalPixels / 3) * ModuleWidth
+                MaxFieldOfView = (lensItem.HorizontalPixels / 3) * ModuleWidth
                 ' In this mode the returned value is the horizontal field of view.
-                WorkingDistance = CalculateLens(lensItem.ParameterA, lensItem.ParameterB, CalcValue, CInt(lensItem.MinWorkingDistance), fieldOfView)
-                lensItem.TbFovh.Text = WorkingDistance
-                If CStr(WorkingDistance) <> "N/A" Then
+                LensResult = CalculateLens(lensItem.ParameterA, lensItem.ParameterB, CalcValue, CInt(lensItem.MinWorkingDistance), MaxFieldOfView)
+                lensItem.TbFovh.Text = LensResult
+                If CStr(LensResult) <> "N/A" Then
                     ' The vertical field of view follows the sensor aspect ratio, so 128 at
                     ' 1920×1200 pixels gives 80.
-                    lensItem.TbFovv.Text = Round(WorkingDistance * (lensItem.VerticalPixels / lensItem.HorizontalPixels), 0)
+                    lensItem.TbFovv.Text = Round(LensResult * (lensItem.VerticalPixels / lensItem.HorizontalPixels), 0)
                     lensItem.TbFovh.BackColor = System.Drawing.Color.White
                     lensItem.TbFovv.BackColor = System.Drawing.Color.White
                     lensItem.TbFovh.ForeColor = Color.Red
@@ -251,19 +251,19 @@ Partial Public Class Form1
                 End If
             Next
             For Each reader In BCRList
-                fieldOfView = (reader.HorizontalPixels / BarcodeType()) * ModuleWidth
+                MaxFieldOfView = (reader.HorizontalPixels / BarcodeType()) * ModuleWidth
                 ' A divisor of 1.3 selects the 1D focus limit, and any other value selects the 2D
                 ' limit.
                 If BarcodeType() = 1.3 Then
-                    MaxRes = reader.MaxFocusDistance1D
+                    MaxFocusingDistance = reader.MaxFocusDistance1D
                 Else
-                    MaxRes = reader.MaxFocusDistance2D
+                    MaxFocusingDistance = reader.MaxFocusDistance2D
                 End If
-                reader.TbFovh.Text = CalculateBCR(CalcValue, reader.OffsetDistance, reader.HorizontalViewingAngle, reader.MinWorkingDistance, fieldOfView, MaxRes)
+                reader.TbFovh.Text = CalculateBCR(CalcValue, reader.OffsetDistance, reader.HorizontalViewingAngle, reader.MinWorkingDistance, MaxFieldOfView, MaxFocusingDistance)
                 ' The text is tested because the result was written as text. The vertical value is
                 ' computed only when the horizontal one is in range.
                 If reader.TbFovh.Text <> "N/A" Then
-                    reader.TbFovv.Text = CalculateBCR(CalcValue, reader.OffsetDistance, reader.VerticalViewingAngle, reader.MinWorkingDistance, fieldOfView, MaxRes)
+                    reader.TbFovv.Text = CalculateBCR(CalcValue, reader.OffsetDistance, reader.VerticalViewingAngle, reader.MinWorkingDistance, MaxFieldOfView, MaxFocusingDistance)
                     reader.TbFovh.BackColor = System.Drawing.Color.White
                     reader.TbFovv.BackColor = System.Drawing.Color.White
                 Else
@@ -276,25 +276,25 @@ Partial Public Class Form1
 
         If RadioButton2.Checked Then
             For Each lensItem In LensList
-                fieldOfView = (lensItem.HorizontalPixels / 3) * ModuleWidth
+                MaxFieldOfView = (lensItem.HorizontalPixels / 3) * ModuleWidth
                 ' In this mode CalculateLens returns the working distance for the entered field of
                 ' view.
-                WorkingDistance = CalculateLens(lensItem.ParameterA, lensItem.ParameterB, CalcValue, CInt(lensItem.MinWorkingDistance), fieldOfView)
-                lensItem.TbWD.Text = WorkingDistance
-                If CStr(WorkingDistance) <> "N/A" Then
+                LensResult = CalculateLens(lensItem.ParameterA, lensItem.ParameterB, CalcValue, CInt(lensItem.MinWorkingDistance), MaxFieldOfView)
+                lensItem.TbWD.Text = LensResult
+                If CStr(LensResult) <> "N/A" Then
                     lensItem.TbWD.BackColor = System.Drawing.Color.White
                 Else
                     lensItem.TbWD.BackColor = System.Drawing.SystemColors.Control
                 End If
             Next
             For Each reader In BCRList
-                fieldOfView = (reader.HorizontalPixels / BarcodeType()) * ModuleWidth
+                MaxFieldOfView = (reader.HorizontalPixels / BarcodeType()) * ModuleWidth
                 If BarcodeType() = 1.3 Then
-                    MaxRes = reader.MaxFocusDistance1D
+                    MaxFocusingDistance = reader.MaxFocusDistance1D
                 Else
-                    MaxRes = reader.MaxFocusDistance2D
+                    MaxFocusingDistance = reader.MaxFocusDistance2D
                 End If
-                reader.TbWD.Text = CalculateBCR(CalcValue, reader.OffsetDistance, reader.HorizontalViewingAngle, reader.MinWorkingDistance, fieldOfView, MaxRes)
+                reader.TbWD.Text = CalculateBCR(CalcValue, reader.OffsetDistance, reader.HorizontalViewingAngle, reader.MinWorkingDistance, MaxFieldOfView, MaxFocusingDistance)
                 If reader.TbWD.Text <> "N/A" Then
                     reader.TbWD.BackColor = System.Drawing.Color.White
                 Else
