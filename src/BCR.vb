@@ -26,17 +26,17 @@ Public Class BCR
     ''' working distance, the three text boxes, the pixel pair and the 1D and 2D focus limits.
     ''' </summary>
     Public Sub New(d0, HAngle, VAngle, MinWD, tb1, tb2, tb3, Hpix, Vpix, MaxFocus1D, MaxFocus2D)
-        OffsetDistance = CType(d0, Integer)
-        HorizontalViewingAngle = CType(HAngle, Integer)
-        VerticalViewingAngle = CType(VAngle, Integer)
-        MinWorkingDistance = CType(MinWD, Integer)
-        TbFovh = CType(tb1, TextBox)
-        TbFovv = CType(tb2, TextBox)
-        TbWD = CType(tb3, TextBox)
-        HorizontalPixels = CType(Hpix, Integer)
-        VerticalPixels = CType(Vpix, Integer)
-        MaxFocusDistance1D = CType(MaxFocus1D, Integer)
-        MaxFocusDistance2D = CType(MaxFocus2D, Integer)
+        OffsetDistance = d0
+        HorizontalViewingAngle = HAngle
+        VerticalViewingAngle = VAngle
+        MinWorkingDistance = MinWD
+        TbFovh = tb1
+        TbFovv = tb2
+        TbWD = tb3
+        HorizontalPixels = Hpix
+        VerticalPixels = Vpix
+        MaxFocusDistance1D = MaxFocus1D
+        MaxFocusDistance2D = MaxFocus2D
     End Sub
 End Class
 

@@ -230,7 +230,7 @@ Partial Public Class Form1
                 ' 1920 pixels at module width 0.2 gives 128.
                 MaxFieldOfView = (lensItem.HorizontalPixels / 3) * ModuleWidth
                 ' In this mode the returned value is the horizontal field of view.
-                LensResult = CalculateLens(lensItem.ParameterA, lensItem.ParameterB, CalcValue, CInt(lensItem.MinWorkingDistance), MaxFieldOfView)
+                LensResult = CalculateLens(lensItem.ParameterA, lensItem.ParameterB, CalcValue, lensItem.MinWorkingDistance, MaxFieldOfView)
                 lensItem.TbFovh.Text = LensResult
                 If CStr(LensResult) <> "N/A" Then
                     ' The vertical field of view follows the sensor aspect ratio, so 128 at
@@ -279,7 +279,7 @@ Partial Public Class Form1
                 MaxFieldOfView = (lensItem.HorizontalPixels / 3) * ModuleWidth
                 ' In this mode CalculateLens returns the working distance for the entered field of
                 ' view.
-                LensResult = CalculateLens(lensItem.ParameterA, lensItem.ParameterB, CalcValue, CInt(lensItem.MinWorkingDistance), MaxFieldOfView)
+                LensResult = CalculateLens(lensItem.ParameterA, lensItem.ParameterB, CalcValue, lensItem.MinWorkingDistance, MaxFieldOfView)
                 lensItem.TbWD.Text = LensResult
                 If CStr(LensResult) <> "N/A" Then
                     lensItem.TbWD.BackColor = System.Drawing.Color.White

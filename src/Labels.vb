@@ -9,9 +9,9 @@ Public Class Labels
     ''' A non-Label argument throws InvalidCastException; Nothing is stored unchanged.
     ''' </summary>
     Public Sub New(lblH, lblV, lblW)
-        lblHor = CType(lblH, Label)
-        lblVer = CType(lblV, Label)
-        lblWD = CType(lblW, Label)
+        lblHor = lblH
+        lblVer = lblV
+        lblWD = lblW
 
     End Sub
 

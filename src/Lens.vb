@@ -20,14 +20,14 @@ Public Class Lens
     ''' counts are rounded, with halves going to the even integer.
     ''' </summary>
     Public Sub New(A, B, MinWD, tb1, tb2, tb3, Hpix, Vpix)
-        ParameterA = CDbl(A)
-        ParameterB = CDbl(B)
-        MinWorkingDistance = CDbl(MinWD)
-        TbFovh = CType(tb1, TextBox)
-        TbFovv = CType(tb2, TextBox)
-        TbWD = CType(tb3, TextBox)
-        HorizontalPixels = CType(Hpix, Integer)
-        VerticalPixels = CType(Vpix, Integer)
+        ParameterA = A
+        ParameterB = B
+        MinWorkingDistance = MinWD
+        TbFovh = tb1
+        TbFovv = tb2
+        TbWD = tb3
+        HorizontalPixels = Hpix
+        VerticalPixels = Vpix
     End Sub
 
 
